@@ -1,0 +1,41 @@
+Public Class RuleTests
+
+    <Fact>
+    Public Sub AlertCodesGiveTheirValuesAndUnlistedCodesGiveMinusOne()
+        Dim expected As New Dictionary(Of Integer, Integer) From {
+            {15, -5}, {26, 10}, {24, -27}, {25, -23}, {21, -25}, {20, -14}, {17, -32}, {19, -26}, {23, -24}}
+        For Each pair In expected
+            Assert.Equal(pair.Value, ComputeAlertCode(pair.Key))
+        Next
+        For Each unlisted In {0, 16, 18, 22, 27, -15}
+            Assert.Equal(-1, ComputeAlertCode(unlisted))
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub StatusCodesGiveTheirValuesAndUnlistedCodesGiveMinusOne()
+        Dim expected As New Dictionary(Of Integer, Integer) From {
+            {37, -49}, {43, -63}, {44, -58}, {49, -19}, {51, -29}, {53, -53}}
+        For Each pair In expected
+            Assert.Equal(pair.Value, ComputeStatusCode(pair.Key))
+        Next
+        For Each unlisted In {0, 38, 45, 50, 52, -37}
+            Assert.Equal(-1, ComputeStatusCode(unlisted))
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub RandomNumbersGiveALeadingOneThenDigitsFromZeroToEight()
+        Assert.Equal(1L, RandomNumbers(0))
+        Dim seenEight As Boolean = False
+        For run As Integer = 1 To 200
+            Dim digits As String = RandomNumbers(6).ToString()
+            Assert.Equal(7, digits.Length)
+            Assert.Equal("1"c, digits(0))
+            Assert.DoesNotContain("9", digits)
+            seenEight = seenEight OrElse digits.Substring(1).Contains("8")
+        Next
+        Assert.True(seenEight)
+    End Sub
+
+End Class
