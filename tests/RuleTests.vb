@@ -2,25 +2,25 @@ Public Class RuleTests
 
     <Fact>
     Public Sub AlertCodesGiveTheirValuesAndUnlistedCodesGiveMinusOne()
-        Dim expected As New Dictionary(Of Integer, Integer) From {
-            {15, -5}, {26, 10}, {24, -27}, {25, -23}, {21, -25}, {20, -14}, {17, -32}, {19, -26}, {23, -24}}
-        For Each pair In expected
-            Assert.Equal(pair.Value, ComputeAlertCode(pair.Key))
-        Next
-        For Each unlisted In {0, 16, 18, 22, 27, -15}
-            Assert.Equal(-1, ComputeAlertCode(unlisted))
-        Next
+        AssertCodes(AddressOf ComputeAlertCode,
+                    New Dictionary(Of Integer, Integer) From {
+                        {15, -5}, {26, 10}, {24, -27}, {25, -23}, {21, -25}, {20, -14}, {17, -32}, {19, -26}, {23, -24}},
+                    {0, 16, 18, 22, 27, -15})
     End Sub
 
     <Fact>
     Public Sub StatusCodesGiveTheirValuesAndUnlistedCodesGiveMinusOne()
-        Dim expected As New Dictionary(Of Integer, Integer) From {
-            {37, -49}, {43, -63}, {44, -58}, {49, -19}, {51, -29}, {53, -53}}
-        For Each pair In expected
-            Assert.Equal(pair.Value, ComputeStatusCode(pair.Key))
+        AssertCodes(AddressOf ComputeStatusCode,
+                    New Dictionary(Of Integer, Integer) From {{37, -49}, {43, -63}, {44, -58}, {49, -19}, {51, -29}, {53, -53}},
+                    {0, 38, 45, 50, 52, -37})
+    End Sub
+
+    Private Shared Sub AssertCodes(compute As Func(Of Integer, Integer), listed As Dictionary(Of Integer, Integer), unlisted As Integer())
+        For Each pair In listed
+            Assert.Equal(pair.Value, compute(pair.Key))
         Next
-        For Each unlisted In {0, 38, 45, 50, 52, -37}
-            Assert.Equal(-1, ComputeStatusCode(unlisted))
+        For Each code In unlisted
+            Assert.Equal(-1, compute(code))
         Next
     End Sub
 
