@@ -18,7 +18,7 @@ Friend Module RandomSource
             Output += Generator.Next(0, 9) * CLng(Math.Pow(10, i))
         Next
 
-        Return (Math.Truncate(Output / 10) + Divider)
+        Return (Output \ 10 + Divider)
 
 
     End Function

@@ -29,8 +29,8 @@ Public Class RuleTests
         Assert.Equal(1L, RandomNumbers(0))
         Dim seenEight As Boolean = False
         For run As Integer = 1 To 200
-            Dim digits As String = RandomNumbers(6).ToString()
-            Assert.Equal(7, digits.Length)
+            Dim digits As String = RandomNumbers(18).ToString()
+            Assert.Equal(19, digits.Length)
             Assert.Equal("1"c, digits(0))
             Assert.DoesNotContain("9", digits)
             seenEight = seenEight OrElse digits.Substring(1).Contains("8")
