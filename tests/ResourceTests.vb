@@ -3,9 +3,9 @@ Public Class ResourceTests
     <Fact>
     Public Sub EachResourceImageLoadsAsABitmap()
         Dim images As Bitmap() = {
-            Global.GaltaVio.My.Resources.StatusGreenIcon, Global.GaltaVio.My.Resources.StatusRedIcon,
-            Global.GaltaVio.My.Resources.StatusAmberIcon, Global.GaltaVio.My.Resources.LogoImage,
-            Global.GaltaVio.My.Resources.SplashImage}
+            Global.GaltaVio.My.Resources.apple_icon, Global.GaltaVio.My.Resources.Checkmark,
+            Global.GaltaVio.My.Resources.Crossmark, Global.GaltaVio.My.Resources.installs,
+            Global.GaltaVio.My.Resources.maintainance}
         For Each image In images
             Assert.NotNull(image)
             Assert.True(image.Width > 0 AndAlso image.Height > 0)

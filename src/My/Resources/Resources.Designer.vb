@@ -49,7 +49,7 @@ Namespace My.Resources
         '''<summary>
         '''  Looks up a localized resource of type System.Drawing.Bitmap.
         '''</summary>
-        Friend ReadOnly Property StatusGreenIcon() As System.Drawing.Bitmap
+        Friend ReadOnly Property apple_icon() As System.Drawing.Bitmap
             Get
                 Dim obj As Object = ResourceManager.GetObject("apple_icon", resourceCulture)
                 Return CType(obj,System.Drawing.Bitmap)
@@ -59,7 +59,7 @@ Namespace My.Resources
         '''<summary>
         '''  Looks up a localized resource of type System.Drawing.Bitmap.
         '''</summary>
-        Friend ReadOnly Property StatusRedIcon() As System.Drawing.Bitmap
+        Friend ReadOnly Property Checkmark() As System.Drawing.Bitmap
             Get
                 Dim obj As Object = ResourceManager.GetObject("Checkmark", resourceCulture)
                 Return CType(obj,System.Drawing.Bitmap)
@@ -69,7 +69,7 @@ Namespace My.Resources
         '''<summary>
         '''  Looks up a localized resource of type System.Drawing.Bitmap.
         '''</summary>
-        Friend ReadOnly Property StatusAmberIcon() As System.Drawing.Bitmap
+        Friend ReadOnly Property Crossmark() As System.Drawing.Bitmap
             Get
                 Dim obj As Object = ResourceManager.GetObject("Crossmark", resourceCulture)
                 Return CType(obj,System.Drawing.Bitmap)
@@ -79,7 +79,7 @@ Namespace My.Resources
         '''<summary>
         '''  Looks up a localized resource of type System.Drawing.Bitmap.
         '''</summary>
-        Friend ReadOnly Property LogoImage() As System.Drawing.Bitmap
+        Friend ReadOnly Property installs() As System.Drawing.Bitmap
             Get
                 Dim obj As Object = ResourceManager.GetObject("installs", resourceCulture)
                 Return CType(obj,System.Drawing.Bitmap)
@@ -89,7 +89,7 @@ Namespace My.Resources
         '''<summary>
         '''  Looks up a localized resource of type System.Drawing.Bitmap.
         '''</summary>
-        Friend ReadOnly Property SplashImage() As System.Drawing.Bitmap
+        Friend ReadOnly Property maintainance() As System.Drawing.Bitmap
             Get
                 Dim obj As Object = ResourceManager.GetObject("maintainance", resourceCulture)
                 Return CType(obj,System.Drawing.Bitmap)
